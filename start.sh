@@ -2,7 +2,6 @@
 # Starts PostgreSQL with the schema, builds the site and serves it on http://127.0.0.1:8080
 set -euo pipefail
 cd "$(dirname "$0")"
-export MONO_IOMAP=all
 
 pg_lsclusters -h | grep -q '^15 main' || pg_createcluster 15 main
 pg_ctlcluster 15 main start 2>/dev/null || true
