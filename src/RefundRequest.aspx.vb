@@ -162,8 +162,11 @@ Partial Class Billing_RefundRequest
                     txtPatientID.Value = _PatientBLL.PatientNumberConvert(txtPatientID.Value.Trim())
                     RunScript("$('#txtPatientID').val('" + HttpUtility.JavaScriptStringEncode(txtPatientID.Value) + "');")
                 End If
-                _genfun.ConvertToDate(txtFrom.Value, fromDate, "dd/MM/yyyy")
-                _genfun.ConvertToDate(txtTo.Value, todate, "dd/MM/yyyy")
+                If Not _genfun.ConvertToDate(txtFrom.Value, fromDate, "dd/MM/yyyy") OrElse Not _genfun.ConvertToDate(txtTo.Value, todate, "dd/MM/yyyy") Then
+                    RunScript("ShowError('Warning','Enter the from and to dates as dd/mm/yyyy');")
+                    txtFrom.Focus()
+                    Return False
+                End If
                 If fromDate > todate Then
                     RunScript("ShowError('Warning','From date cannot be greater than to date');")
                     _genfun.RunScript(Me, "$('#divDrugScheduleResult').attr('src','');", True)

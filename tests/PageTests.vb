@@ -55,8 +55,11 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub SearchWarnsOfAReversedRangeAndOfNoRecords()
+    Public Sub SearchWarnsOfAMissingOrReversedRangeAndOfNoRecords()
         Dim page As String = SignIn("/Collection/RefundRequest.aspx")
+        Dim missing As String = PostBack(page, "btSearch", "", "", "", Today, "")
+        Assert.Contains("ShowError('Warning','Enter the from and to dates as dd/mm/yyyy')", missing)
+        Assert.DoesNotContain("800002", missing)
         Dim reversed As String = PostBack(page, "btSearch", "", "", Today, Yesterday, "")
         Assert.Contains("ShowError('Warning','From date cannot be greater than to date')", reversed)
         Assert.DoesNotContain("800001", reversed)
