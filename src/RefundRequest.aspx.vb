@@ -183,7 +183,7 @@ Partial Class Billing_RefundRequest
                 End If
                 strscondition = strscondition.Trim
                 If txtBillNo.Value <> "" Then txtBillNo.Value = txtBillNo.Value.PadLeft(6, "0"c)
-                dt = _RefundRequestBLL.GetBillingDetailsForRefundApprovalByatient(fromDate, todate, strscondition, Session("HoCode").ToString, txtPatientID.Value, txtBillNo.Value)
+                dt = _RefundRequestBLL.GetBillingDetailsForRefundApprovalByPatient(fromDate, todate, strscondition, Session("HoCode").ToString, txtPatientID.Value, txtBillNo.Value)
                 If Not dt Is Nothing AndAlso dt.Rows.Count > 0 Then
                     dt.Columns.Add("D_name")
                     For intRow As Integer = 0 To dt.Rows.Count - 1

@@ -4,7 +4,7 @@ Public Class BillingTests
     Private Shared ReadOnly Day As New DateTime(2026, 3, 10)
 
     Private Shared Function BillNumbers(ByVal fromDate As DateTime, ByVal toDate As DateTime, ByVal condition As String, ByVal patientNo As String, ByVal billNo As String) As String
-        Dim bills As DataTable = New RefundRequestBLL().GetBillingDetailsForRefundApprovalByatient(fromDate, toDate, condition, "TB", patientNo, billNo)
+        Dim bills As DataTable = New RefundRequestBLL().GetBillingDetailsForRefundApprovalByPatient(fromDate, toDate, condition, "TB", patientNo, billNo)
         Return String.Join(",", bills.Rows.Cast(Of DataRow).Select(Function(row) row("bm_no").ToString()))
     End Function
 
@@ -25,7 +25,7 @@ Public Class BillingTests
         Assert.Equal("900003", BillNumbers(Day, Day, "patient.ptc_ptname LIKE '%DUNN%'", "", ""))
         Assert.Equal("", BillNumbers(Day, Day, "", "TB00000002", "900002"))
 
-        Dim bill As DataRow = New RefundRequestBLL().GetBillingDetailsForRefundApprovalByatient(Day, Day, "", "TB", "TB00000002", "").Rows(0)
+        Dim bill As DataRow = New RefundRequestBLL().GetBillingDetailsForRefundApprovalByPatient(Day, Day, "", "TB", "TB00000002", "").Rows(0)
         Assert.Equal(New Object() {"TB00000002", "CARL DUNN", "Test Doctor", "Test Department", "Cash", 30D},
                      New Object() {bill("PT_NO"), bill("ptc_ptname"), bill("DOC_NAME"), bill("OUC_DESC"), bill("CACRDesc"), bill("bmn_netamt")})
     End Sub

@@ -6,7 +6,7 @@ Namespace Cylaza.Sysatro.CAS
         ''' The hospital's bills dated fromDate to toDate (whole days), narrowed to patientNo and billNo where given;
         ''' condition is SQL on the table patient, appended as given.
         ''' </summary>
-        Public Function GetBillingDetailsForRefundApprovalByatient(ByVal fromDate As DateTime, ByVal toDate As DateTime, ByVal condition As String, ByVal hoCode As String, ByVal patientNo As String, ByVal billNo As String) As DataTable
+        Public Function GetBillingDetailsForRefundApprovalByPatient(ByVal fromDate As DateTime, ByVal toDate As DateTime, ByVal condition As String, ByVal hoCode As String, ByVal patientNo As String, ByVal billNo As String) As DataTable
             Dim sql As String = "SELECT patient.pt_no AS ""PT_NO"", patient.ptc_ptname, patient.ptn_yearage, patient.ptc_sex, bill.bmc_billtype AS ""BillType"", bill.bm_no," &
                 " bill.bmd_date, doctor.doc_name AS ""DOC_NAME"", outlet.ouc_desc AS ""OUC_DESC"", CASE bill.bmc_cacr WHEN 'C' THEN 'Cash' ELSE 'Credit' END AS ""CACRDesc""," &
                 " bill.bmn_netamt, bill.bmc_slno, bill.do_code, bill.bmc_cacr AS ""BMC_CACR"", bill.ou_code AS ""OU_CODE"", bill.ip_no AS ""IP_NO"", bill.bmn_patientcollected AS ""PatientCollected""" &
