@@ -51,7 +51,6 @@ Partial Class Billing_RefundRequest
             If Not IsPostBack Then
 
                 divPatSearch.Visible = True
-                Dim [cdate] As Date = Now.Date
 
                 If Len(Request("PT_NO")) > 0 Then
                     txtPatientID.Value = Request("PT_NO")
@@ -86,17 +85,7 @@ Partial Class Billing_RefundRequest
 
     Protected Sub btSearch_ServerClick(sender As Object, e As EventArgs) Handles btSearch.ServerClick
         Try
-            Dim _RegistrationBLL As New RegistrationBLL
             hidFrom.Value = txtFrom.Value
-            Dim strscondition As String
-            Dim strUHID As String
-
-            Dim dtDummy As DataTable
-            Dim strBillNumber As String = ""
-
-            strscondition = ""
-            strUHID = ""
-            dtDummy = New DataTable
 
             If txtPatientID.Value.Trim.Length > 0 Then
                 Dim _PatientBLL As New patientBLL
