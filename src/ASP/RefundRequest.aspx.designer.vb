@@ -357,7 +357,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control11(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("PT_NO"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -373,7 +372,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control12(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("ptc_ptname"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -389,7 +387,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control13(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("ptn_yearage"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -405,7 +402,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control14(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("ptc_sex"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -421,7 +417,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control15(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("bmc_slno"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -437,7 +432,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control16(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("bm_no"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -453,7 +447,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control17(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("do_code"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -469,7 +462,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control18(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("BMC_CACR"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -485,7 +477,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control19(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("OU_CODE"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -501,7 +492,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control20(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("BillType"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -517,7 +507,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control21(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("BMC_CACR"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -532,7 +521,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control22(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HiddenField = CType(sender, HiddenField)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("IP_NO"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -547,7 +535,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control23(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HiddenField = CType(sender, HiddenField)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("bmd_date"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -562,7 +549,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control24(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HiddenField = CType(sender, HiddenField)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("bmn_netamt"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -577,7 +563,6 @@ Namespace ASP
 
         Public Sub __DataBinding__control25(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HiddenField = CType(sender, HiddenField)
-            Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.Value = Convert.ToString(Me.Eval("PatientCollected"), CultureInfo.CurrentCulture)
         End Sub
 
